@@ -1,0 +1,114 @@
+Imports System.Net
+Imports System.Reflection
+Imports Batterie_anzeige.My
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Each test gets its own USERPROFILE and battery file, a design store address that refuses at
+''' once, and gets back the settings it changed; the forms it opened are closed.
+''' </summary>
+Public MustInherit Class FormTest
+    Implements IDisposable
+
+    Private Shared ReadOnly Namen As String() = {"Bild", "BildNR", "Interval", "LinkText", "MainPath", "Pfad2", "Sprache", "Taskbar", "WebBack"}
+    Private ReadOnly Alt As New Dictionary(Of String, Object)
+    Private ReadOnly AltProfil As String = Environment.GetEnvironmentVariable("USERPROFILE")
+    Protected ReadOnly Ordner As String = Path.Combine(Path.GetTempPath(), "bb-" & Guid.NewGuid().ToString("N"))
+    Protected ReadOnly Profil As String = Ordner & "/"
+
+    Protected Sub New()
+        Directory.CreateDirectory(Ordner)
+        For Each n In Namen
+            Alt(n) = Settings(n)
+        Next
+        Settings.WebBack = "http://127.0.0.1:1/Back.jpg"
+        Environment.SetEnvironmentVariable("USERPROFILE", Profil)
+        Batterie("57")
+    End Sub
+
+    Protected Sub Batterie(prozent As String)
+        Batterie_anzeige.PowerStatus.CapacityFile = Path.Combine(Ordner, "capacity")
+        File.WriteAllText(Batterie_anzeige.PowerStatus.CapacityFile, prozent)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f In Application.OpenForms.Cast(Of Form).ToList()
+            f.Close()
+        Next
+        For Each n In Namen
+            Settings(n) = Alt(n)
+        Next
+        Settings.Save()
+        Environment.SetEnvironmentVariable("USERPROFILE", AltProfil)
+        Directory.Delete(Ordner, True)
+    End Sub
+
+    Friend Shared ReadOnly Property Forms As MyProject.MyForms
+        Get
+            Return MyProject.Forms
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Raises an event the way the control itself does, through its protected OnXxx method, so
+    ''' that the form's Handles clause is what runs.
+    ''' </summary>
+    Protected Shared Sub Raise(ziel As Object, onMethode As String, Optional e As EventArgs = Nothing)
+        ziel.GetType().GetMethod(onMethode, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(ziel, {If(e, EventArgs.Empty)})
+    End Sub
+
+    ''' <summary>
+    ''' Calls a form's own private method, for the step that a modal dialog would start.
+    ''' </summary>
+    Protected Shared Sub Aufruf(form As Form, methode As String)
+        form.GetType().GetMethod(methode, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(form, Nothing)
+    End Sub
+
+    Protected Shared Function Offen(Of T As Form)() As T
+        Return Application.OpenForms.OfType(Of T)().SingleOrDefault()
+    End Function
+
+    Protected Shared Function Bild(breite As Integer, hoehe As Integer) As Bitmap
+        Return New Bitmap(breite, hoehe)
+    End Function
+End Class
+
+''' <summary>
+''' The design store on 127.0.0.1: answers every request with a PNG of the size that is set.
+''' </summary>
+Public Class Designserver
+    Implements IDisposable
+
+    Private ReadOnly Listener As New HttpListener()
+    Public Property Groesse As New Size(40, 30)
+    Public ReadOnly Adresse As String
+
+    Public Sub New()
+        Dim port = New Random().Next(20000, 60000)
+        Adresse = "http://127.0.0.1:" & port & "/Back.jpg"
+        Listener.Prefixes.Add("http://127.0.0.1:" & port & "/")
+        Listener.Start()
+        Listener.BeginGetContext(AddressOf Antworten, Nothing)
+    End Sub
+
+    Private Sub Antworten(ar As IAsyncResult)
+        Dim ctx As HttpListenerContext
+        Try
+            ctx = Listener.EndGetContext(ar)
+        Catch ex As Exception
+            Return
+        End Try
+        Listener.BeginGetContext(AddressOf Antworten, Nothing)
+        Using bmp As New Bitmap(Groesse.Width, Groesse.Height), ms As New MemoryStream()
+            bmp.Save(ms, Imaging.ImageFormat.Png)
+            ctx.Response.ContentType = "image/png"
+            ctx.Response.OutputStream.Write(ms.ToArray(), 0, CInt(ms.Length))
+        End Using
+        ctx.Response.Close()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Listener.Close()
+    End Sub
+End Class
