@@ -58,7 +58,7 @@ Public Class Form2Tests
     <Fact>
     Public Sub Designstore_LaedtBeimStartUndMitButton7()
         Using server As New Designserver()
-            Settings.WebBack = server.Adresse
+            Settings("WebBack") = server.Adresse
             Dim f = Forms.Form2
             f.Show()
             f.TabControl1.SelectedTab = f.TabPage5
@@ -69,7 +69,7 @@ Public Class Form2Tests
             Dim geladen = f.PictureBox13.Image
             Assert.Equal(New Size(50, 20), geladen.Size)
 
-            Settings.WebBack = "http://127.0.0.1:1/Back.jpg"
+            Settings("WebBack") = "http://127.0.0.1:1/Back.jpg"
             f.Button7.PerformClick()
             Assert.Same(geladen, f.PictureBox13.Image)
         End Using
@@ -78,7 +78,7 @@ Public Class Form2Tests
     <Fact>
     Public Sub Speichern_SchreibtDasStoreDesignAlsBackJpg()
         Using server As New Designserver()
-            Settings.WebBack = server.Adresse
+            Settings("WebBack") = server.Adresse
             Settings.BildNR = "2"
             Dim f = Forms.Form2
             f.Show()
@@ -97,7 +97,7 @@ Public Class Form2Tests
         Directory.CreateDirectory(Profil & "\Documents\Tortavo SystemInfo\")
         Directory.CreateDirectory(Back)
         Using server As New Designserver()
-            Settings.WebBack = server.Adresse
+            Settings("WebBack") = server.Adresse
             Dim f = Forms.Form2
             f.Show()
             f.CheckBox10.Checked = True
@@ -111,7 +111,7 @@ Public Class Form2Tests
     <Fact>
     Public Sub Store_OeffnetUndDesignstoreHaekchenFolgtRadioButton1()
         Using server As New Designserver()
-            Settings.WebBack = server.Adresse
+            Settings("WebBack") = server.Adresse
             Settings.Bild = "1"
             Dim f = Forms.Form2
             f.Show()
@@ -137,7 +137,7 @@ Public Class Form2Tests
         Settings.MainPath = ""
         Dim gewaehlt = Path.Combine(Ordner, "Designs")
         Using server As New Designserver()
-            Settings.WebBack = server.Adresse
+            Settings("WebBack") = server.Adresse
             Dim f = Forms.Form2
             f.Show()
             f.Button1.PerformClick()

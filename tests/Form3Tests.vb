@@ -7,7 +7,9 @@ Public Class Form3Tests
 
     <Fact>
     Public Sub Start_ZeigtBatterieCpuUndRam()
-        Dim f = Forms.Form3
+        Dim app As New MyApplication()
+        Aufruf(app, "OnCreateMainForm")
+        Dim f = CType(GetType(ApplicationServices.WindowsFormsApplicationBase).GetProperty("MainForm", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(app), Form3)
         f.Show()
 
         Assert.Equal("Batterie 57 %", f.Label1.Text)
@@ -163,13 +165,13 @@ Public Class Form3Tests
         Settings.Bild = "1"
 
         Settings.BildNR = "2"
-        Bild(30, 10).Save(back1)
+        Call New Bitmap(30, 10).Save(back1)
         Dim f = Forms.Form3
         f.Show()
         Assert.Same(f.PictureBox13.Image, f.PictureBox5.Image)
         f.Close()
 
-        Bild(20, 10).Save(back)
+        Call New Bitmap(20, 10).Save(back)
         f = Forms.Form3
         f.Show()
         Assert.Equal(New Size(30, 10), f.PictureBox5.Image.Size)

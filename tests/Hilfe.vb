@@ -22,7 +22,7 @@ Public MustInherit Class FormTest
         For Each n In Namen
             Alt(n) = Settings(n)
         Next
-        Settings.WebBack = "http://127.0.0.1:1/Back.jpg"
+        Settings("WebBack") = "http://127.0.0.1:1/Back.jpg"
         Environment.SetEnvironmentVariable("USERPROFILE", Profil)
         Batterie("57")
     End Sub
@@ -61,16 +61,12 @@ Public MustInherit Class FormTest
     ''' <summary>
     ''' Calls a form's own private method, for the step that a modal dialog would start.
     ''' </summary>
-    Protected Shared Sub Aufruf(form As Form, methode As String)
-        form.GetType().GetMethod(methode, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(form, Nothing)
+    Protected Shared Sub Aufruf(ziel As Object, methode As String)
+        ziel.GetType().GetMethod(methode, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(ziel, Nothing)
     End Sub
 
     Protected Shared Function Offen(Of T As Form)() As T
         Return Application.OpenForms.OfType(Of T)().SingleOrDefault()
-    End Function
-
-    Protected Shared Function Bild(breite As Integer, hoehe As Integer) As Bitmap
-        Return New Bitmap(breite, hoehe)
     End Function
 End Class
 

@@ -150,16 +150,13 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("http://softwarehouse.example/Software/BatterieBar/Store/Back.jpg")>  _
-        Public Property WebBack() As String
+        Public ReadOnly Property WebBack() As String
             Get
                 Return CType(Me("WebBack"),String)
             End Get
-            Set
-                Me("WebBack") = value
-            End Set
         End Property
     End Class
 End Namespace
