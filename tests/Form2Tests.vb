@@ -16,7 +16,7 @@ Public Class Form2Tests
         Settings.Sprache = "DE"
         Settings.Interval = "1"
         Settings.Taskbar = "YES"
-        Dim f = Forms.Form2
+        Dim f = MyProject.Forms.Form2
         f.Show()
 
         Assert.True(f.RadioButton5.Checked)
@@ -30,7 +30,7 @@ Public Class Form2Tests
     <Fact>
     Public Sub Laden_FrBenenntUm()
         Settings.Sprache = "FR"
-        Dim f = Forms.Form2
+        Dim f = MyProject.Forms.Form2
         f.Show()
 
         Assert.True(f.RadioButton12.Checked)
@@ -42,7 +42,7 @@ Public Class Form2Tests
 
     <Fact>
     Public Sub Speichern_SpeichertDesignSpracheUndIntervall()
-        Dim f = Forms.Form2
+        Dim f = MyProject.Forms.Form2
         f.Show()
         Raise(f.PictureBox9, "OnClick")
         Assert.True(f.RadioButton4.Checked)
@@ -59,7 +59,7 @@ Public Class Form2Tests
     Public Sub Designstore_LaedtBeimStartUndMitButton7()
         Using server As New Designserver()
             Settings("WebBack") = server.Adresse
-            Dim f = Forms.Form2
+            Dim f = MyProject.Forms.Form2
             f.Show()
             f.TabControl1.SelectedTab = f.TabPage5
             Assert.Equal(New Size(40, 30), f.PictureBox13.Image.Size)
@@ -80,7 +80,7 @@ Public Class Form2Tests
         Using server As New Designserver()
             Settings("WebBack") = server.Adresse
             Settings.BildNR = "2"
-            Dim f = Forms.Form2
+            Dim f = MyProject.Forms.Form2
             f.Show()
             f.Button1.PerformClick()
         End Using
@@ -98,7 +98,7 @@ Public Class Form2Tests
         Directory.CreateDirectory(Back)
         Using server As New Designserver()
             Settings("WebBack") = server.Adresse
-            Dim f = Forms.Form2
+            Dim f = MyProject.Forms.Form2
             f.Show()
             f.CheckBox10.Checked = True
             f.Button1.PerformClick()
@@ -113,7 +113,7 @@ Public Class Form2Tests
         Using server As New Designserver()
             Settings("WebBack") = server.Adresse
             Settings.Bild = "1"
-            Dim f = Forms.Form2
+            Dim f = MyProject.Forms.Form2
             f.Show()
             f.TabControl1.SelectedTab = f.TabPage5
             f.Button4.PerformClick()
@@ -138,7 +138,7 @@ Public Class Form2Tests
         Dim gewaehlt = Path.Combine(Ordner, "Designs")
         Using server As New Designserver()
             Settings("WebBack") = server.Adresse
-            Dim f = Forms.Form2
+            Dim f = MyProject.Forms.Form2
             f.Show()
             f.Button1.PerformClick()
             Assert.Empty(Directory.GetFiles(Ordner, "*Back*", SearchOption.AllDirectories))
@@ -149,7 +149,7 @@ Public Class Form2Tests
             Assert.True(wahl.IsDisposed)
             Assert.Equal(gewaehlt, Settings.MainPath)
 
-            f = Forms.Form2
+            f = MyProject.Forms.Form2
             f.Show()
             f.Button1.PerformClick()
         End Using
@@ -159,7 +159,7 @@ Public Class Form2Tests
 
     <Fact>
     Public Sub AutostartAddOn_WirdErkannt()
-        Dim f = Forms.Form2
+        Dim f = MyProject.Forms.Form2
         f.Show()
         f.TabControl1.SelectedTab = f.TabPage6
         Assert.False(f.CheckBox11.Checked)
@@ -168,7 +168,7 @@ Public Class Form2Tests
         f.Close()
 
         File.WriteAllText(Profil & "\AppData\Roaming\Microsoft\Windows\Start Menu\Programs\Startup\AutostartBatterieBar.exe", "")
-        f = Forms.Form2
+        f = MyProject.Forms.Form2
         f.Show()
         f.TabControl1.SelectedTab = f.TabPage2
         Assert.True(f.CheckBox11.Checked)
@@ -179,7 +179,7 @@ Public Class Form2Tests
     <Fact>
     Public Sub Autostart_KopiertDieExeUndEntferntSie()
         Dim ziel = Environment.GetFolderPath(Environment.SpecialFolder.Startup) & "\Batterie anzeige.exe"
-        Dim f = Forms.Form2
+        Dim f = MyProject.Forms.Form2
         f.RegisterAutostart("Batterie anzeige")
         Assert.Equal(File.ReadAllBytes("Batterie anzeige.exe"), File.ReadAllBytes(ziel))
 
@@ -189,7 +189,7 @@ Public Class Form2Tests
 
     <Fact>
     Public Sub AltesDesign_ZeigtDieBatterie()
-        Dim f = Forms.Form2
+        Dim f = MyProject.Forms.Form2
         f.Show()
         Raise(f.Button3, "OnClick")
 

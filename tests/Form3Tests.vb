@@ -27,7 +27,7 @@ Public Class Form3Tests
     <InlineData("FR", "réglages")>
     Public Sub Start_DeUndFrBenennenMenueUndLabel1(sprache As String, text As String)
         Settings.Sprache = sprache
-        Dim f = Forms.Form3
+        Dim f = MyProject.Forms.Form3
         f.Show()
 
         Assert.Equal(text, f.SettingsToolStripMenuItem.Text)
@@ -37,7 +37,7 @@ Public Class Form3Tests
 
     <Fact>
     Public Sub Timer4_ZeigtUhrzeitCpuUndRam()
-        Dim f = Forms.Form3
+        Dim f = MyProject.Forms.Form3
         f.Show()
         Raise(f.Timer4, "OnTick")
 
@@ -62,7 +62,7 @@ Public Class Form3Tests
         Dim altPfad = Environment.GetEnvironmentVariable("PATH")
         Try
             Dim gesagt = Sprachausgabe()
-            Dim f = Forms.Form3
+            Dim f = MyProject.Forms.Form3
             f.Show()
             Batterie("20")
             Raise(f.Timer3, "OnTick")
@@ -84,7 +84,7 @@ Public Class Form3Tests
         Dim altPfad = Environment.GetEnvironmentVariable("PATH")
         Try
             Dim gesagt = Sprachausgabe()
-            Dim f = Forms.Form3
+            Dim f = MyProject.Forms.Form3
             f.Show()
             Batterie("19")
             Raise(f.Timer3, "OnTick")
@@ -98,7 +98,7 @@ Public Class Form3Tests
 
     <Fact>
     Public Sub Screenshot_WirdAlsPngGespeichert()
-        Dim f = Forms.Form3
+        Dim f = MyProject.Forms.Form3
         f.Show()
         f.PictureBox14.Image = f.screencapture()
         f.SaveFileDialog1.FileName = Path.Combine(Ordner, "ScreenShot.png")
@@ -112,7 +112,7 @@ Public Class Form3Tests
 
     <Fact>
     Public Sub Hover_ZeigtUndVerbirgtDieLabels()
-        Dim f = Forms.Form3
+        Dim f = MyProject.Forms.Form3
         f.Show()
         For Each paar In {Tuple.Create(f.ProgressBar1, f.Label7), Tuple.Create(f.ProgressBar2, f.Label3), Tuple.Create(f.ProgressBar3, f.Label4)}
             Raise(paar.Item1, "OnMouseEnter")
@@ -132,12 +132,12 @@ Public Class Form3Tests
 
     <Fact>
     Public Sub Einstellungen_OeffnenAusKontextUndTraymenue()
-        Dim f = Forms.Form3
+        Dim f = MyProject.Forms.Form3
         f.Show()
         For Each eintrag In {f.SettingsToolStripMenuItem, f.ToolStripMenuItem1}
             eintrag.PerformClick()
             Dim einstellungen = Offen(Of Form2)()
-            Assert.Same(Forms.Form2, einstellungen)
+            Assert.Same(MyProject.Forms.Form2, einstellungen)
             einstellungen.Close()
         Next
     End Sub
@@ -152,7 +152,7 @@ Public Class Form3Tests
     <InlineData("8", "PictureBox10")>
     Public Sub Design_NimmtDasBildSeinerPictureBox(bild As String, quelle As String)
         Settings.Bild = bild
-        Dim f = Forms.Form3
+        Dim f = MyProject.Forms.Form3
         f.Show()
 
         Assert.Same(CType(f.Controls(quelle), PictureBox).Image, f.PictureBox5.Image)
@@ -166,19 +166,19 @@ Public Class Form3Tests
 
         Settings.BildNR = "2"
         Call New Bitmap(30, 10).Save(back1)
-        Dim f = Forms.Form3
+        Dim f = MyProject.Forms.Form3
         f.Show()
         Assert.Same(f.PictureBox13.Image, f.PictureBox5.Image)
         f.Close()
 
         Call New Bitmap(20, 10).Save(back)
-        f = Forms.Form3
+        f = MyProject.Forms.Form3
         f.Show()
         Assert.Equal(New Size(30, 10), f.PictureBox5.Image.Size)
         f.Close()
 
         Settings.BildNR = "1"
-        f = Forms.Form3
+        f = MyProject.Forms.Form3
         f.Show()
         Assert.Equal(New Size(20, 10), f.PictureBox5.Image.Size)
     End Sub
@@ -188,7 +188,7 @@ Public Class Form3Tests
     <InlineData("1", 1000)>
     Public Sub Intervall_SetztTimer3(intervall As String, ms As Integer)
         Settings.Interval = intervall
-        Dim f = Forms.Form3
+        Dim f = MyProject.Forms.Form3
         f.Show()
 
         Assert.Equal(ms, f.Timer3.Interval)

@@ -44,12 +44,6 @@ Public MustInherit Class FormTest
         Directory.Delete(Ordner, True)
     End Sub
 
-    Friend Shared ReadOnly Property Forms As MyProject.MyForms
-        Get
-            Return MyProject.Forms
-        End Get
-    End Property
-
     ''' <summary>
     ''' Raises an event the way the control itself does, through its protected OnXxx method, so
     ''' that the form's Handles clause is what runs.
@@ -59,7 +53,7 @@ Public MustInherit Class FormTest
     End Sub
 
     ''' <summary>
-    ''' Calls a form's own private method, for the step that a modal dialog would start.
+    ''' Calls a protected or private method of the program, e.g. the step after a modal dialog.
     ''' </summary>
     Protected Shared Sub Aufruf(ziel As Object, methode As String)
         ziel.GetType().GetMethod(methode, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(ziel, Nothing)
