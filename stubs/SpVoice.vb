@@ -8,7 +8,7 @@ Public Class SpVoice
     ''' Returns when espeak-ng is done, as SAPI's Speak does by default.
     ''' </summary>
     Public Sub Speak(ByVal Text As String)
-        Using espeak As Process = Process.Start("espeak-ng", """" & Text & """")
+        Using espeak As System.Diagnostics.Process = System.Diagnostics.Process.Start("espeak-ng", """" & Text & """")
             espeak.WaitForExit()
         End Using
     End Sub

@@ -42,6 +42,12 @@ Public Class Form2Tests
 
     <Fact>
     Public Sub Speichern_SpeichertDesignSpracheUndIntervall()
+        ImProgramm(AddressOf Speichern)
+        ImProgramm(AddressOf NaechsterStart)
+    End Sub
+
+    Private Shared Sub Speichern()
+        Settings("WebBack") = "http://127.0.0.1:1/Back.jpg"
         Dim f = MyProject.Forms.Form2
         f.Show()
         Raise(f.PictureBox9, "OnClick")
@@ -49,10 +55,12 @@ Public Class Form2Tests
         f.RadioButton12.Checked = True
         f.RadioButton13.Checked = True
         f.Button1.PerformClick()
-
         Assert.True(f.IsDisposed)
-        Settings.Reload()
-        Assert.Equal({"4", "FR", "1"}, {Settings.Bild, Settings.Sprache, Settings.Interval})
+    End Sub
+
+    Private Shared Sub NaechsterStart()
+        Assert.Equal("réglages", MyProject.Forms.Form3.SettingsToolStripMenuItem.Text)
+        Assert.Equal({"4", "FR", "1", "NO"}, {Settings.Bild, Settings.Sprache, Settings.Interval, Settings.Taskbar})
     End Sub
 
     <Fact>
@@ -185,6 +193,31 @@ Public Class Form2Tests
 
         f.RemoveAutostart("Batterie anzeige")
         Assert.False(File.Exists(ziel))
+    End Sub
+
+    <Fact>
+    Public Sub Links_GehenAnXdgOpenUndDasFensterBleibtOffen()
+        Dim uebergeben = Aufzeichner("xdg-open")
+        Dim spenden = "http://www.softwarehouse.example/Donate.html"
+        Dim f = MyProject.Forms.Form2
+        f.Show()
+        Dim links = {Tuple.Create(Of Control, String)(f.Button5, "http://softwarehouse.example/"),
+                     Tuple.Create(Of Control, String)(f.Button2, "http://softwarehouse.example/Software/SystemInfo/SystemInfo.html"),
+                     Tuple.Create(Of Control, String)(f.Button6, spenden),
+                     Tuple.Create(Of Control, String)(f.Button8, spenden),
+                     Tuple.Create(Of Control, String)(f.Button9, "http://softwarehouse.example/Software/BatterieBar/Autostart%20Add-On.html"),
+                     Tuple.Create(Of Control, String)(f.Label1, spenden),
+                     Tuple.Create(Of Control, String)(f.PictureBox2, spenden),
+                     Tuple.Create(Of Control, String)(f.PictureBox12, "http://softwarehouse.example")}
+        For i = 0 To links.Length - 1
+            Raise(links(i).Item1, "OnClick")
+            Dim bis = Date.Now.AddSeconds(10)
+            While (Not File.Exists(uebergeben) OrElse File.ReadAllLines(uebergeben).Length <= i) AndAlso Date.Now < bis
+                Threading.Thread.Sleep(20)
+            End While
+            Assert.Equal(links(i).Item2, File.ReadAllLines(uebergeben).Last())
+        Next
+        Assert.Same(f, Offen(Of Form2)())
     End Sub
 
     <Fact>

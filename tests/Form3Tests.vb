@@ -46,54 +46,33 @@ Public Class Form3Tests
         Assert.Matches("^RAM [\d.,]+ GB$", f.Label4.Text)
     End Sub
 
-    ''' <summary>
-    ''' Puts an espeak-ng first in PATH that writes down what it is asked to say.
-    ''' </summary>
-    Private Function Sprachausgabe() As String
-        Dim skript = Path.Combine(Ordner, "espeak-ng")
-        File.WriteAllText(skript, "#!/bin/sh" & vbLf & "echo ""$*"" >> """ & Ordner & "/gesagt""" & vbLf)
-        Process.Start("chmod", "+x """ & skript & """").WaitForExit()
-        Environment.SetEnvironmentVariable("PATH", Ordner & ":" & Environment.GetEnvironmentVariable("PATH"))
-        Return Path.Combine(Ordner, "gesagt")
-    End Function
-
     <Fact>
     Public Sub Timer3_WarntBei20EinmalUndGibtDieSperreUeber20Frei()
-        Dim altPfad = Environment.GetEnvironmentVariable("PATH")
-        Try
-            Dim gesagt = Sprachausgabe()
-            Dim f = MyProject.Forms.Form3
-            f.Show()
-            Batterie("20")
-            Raise(f.Timer3, "OnTick")
-            Assert.Equal("Batterie 20 %", f.Label1.Text)
-            Assert.True(f.CheckBox1.Checked)
-            Raise(f.Timer3, "OnTick")
-            Assert.Equal({"Attention, low battery status"}, File.ReadAllLines(gesagt))
+        Dim gesagt = Aufzeichner("espeak-ng")
+        Dim f = MyProject.Forms.Form3
+        f.Show()
+        Batterie("20")
+        Raise(f.Timer3, "OnTick")
+        Assert.Equal("Batterie 20 %", f.Label1.Text)
+        Assert.True(f.CheckBox1.Checked)
+        Raise(f.Timer3, "OnTick")
+        Assert.Equal({"Attention, low battery status"}, File.ReadAllLines(gesagt))
 
-            Batterie("21")
-            Raise(f.Timer3, "OnTick")
-            Assert.False(f.CheckBox1.Checked)
-        Finally
-            Environment.SetEnvironmentVariable("PATH", altPfad)
-        End Try
+        Batterie("21")
+        Raise(f.Timer3, "OnTick")
+        Assert.False(f.CheckBox1.Checked)
     End Sub
 
     <Fact>
     Public Sub Timer3_WarntNichtUnter20()
-        Dim altPfad = Environment.GetEnvironmentVariable("PATH")
-        Try
-            Dim gesagt = Sprachausgabe()
-            Dim f = MyProject.Forms.Form3
-            f.Show()
-            Batterie("19")
-            Raise(f.Timer3, "OnTick")
+        Dim gesagt = Aufzeichner("espeak-ng")
+        Dim f = MyProject.Forms.Form3
+        f.Show()
+        Batterie("19")
+        Raise(f.Timer3, "OnTick")
 
-            Assert.False(f.CheckBox1.Checked)
-            Assert.False(File.Exists(gesagt))
-        Finally
-            Environment.SetEnvironmentVariable("PATH", altPfad)
-        End Try
+        Assert.False(f.CheckBox1.Checked)
+        Assert.False(File.Exists(gesagt))
     End Sub
 
     <Fact>

@@ -14,6 +14,7 @@ Public MustInherit Class FormTest
     Private Shared ReadOnly Namen As String() = {"Bild", "BildNR", "Interval", "LinkText", "MainPath", "Pfad2", "Sprache", "Taskbar", "WebBack"}
     Private ReadOnly Alt As New Dictionary(Of String, Object)
     Private ReadOnly AltProfil As String = Environment.GetEnvironmentVariable("USERPROFILE")
+    Private ReadOnly AltPfad As String = Environment.GetEnvironmentVariable("PATH")
     Protected ReadOnly Ordner As String = Path.Combine(Path.GetTempPath(), "bb-" & Guid.NewGuid().ToString("N"))
     Protected ReadOnly Profil As String = Ordner & "/"
 
@@ -41,8 +42,21 @@ Public MustInherit Class FormTest
         Next
         Settings.Save()
         Environment.SetEnvironmentVariable("USERPROFILE", AltProfil)
+        Environment.SetEnvironmentVariable("PATH", AltPfad)
         Directory.Delete(Ordner, True)
     End Sub
+
+    ''' <summary>
+    ''' Puts a command first in PATH that writes down what it is given, one call a line, in the
+    ''' file whose path it returns.
+    ''' </summary>
+    Protected Function Aufzeichner(befehl As String) As String
+        Dim skript = Path.Combine(Ordner, befehl)
+        File.WriteAllText(skript, "#!/bin/sh" & vbLf & "echo ""$*"" >> """ & skript & ".log""" & vbLf)
+        System.Diagnostics.Process.Start("chmod", "+x """ & skript & """").WaitForExit()
+        Environment.SetEnvironmentVariable("PATH", Ordner & ":" & AltPfad)
+        Return skript & ".log"
+    End Function
 
     ''' <summary>
     ''' Raises an event the way the control itself does, through its protected OnXxx method, so
@@ -57,6 +71,41 @@ Public MustInherit Class FormTest
     ''' </summary>
     Protected Shared Sub Aufruf(ziel As Object, methode As String)
         ziel.GetType().GetMethod(methode, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(ziel, Nothing)
+    End Sub
+
+    ''' <summary>
+    ''' Starts the built program in an AppDomain of its own, as a user does: it reads its own config,
+    ''' keeps its user.config under this test's folder and runs the step once its window is up, then
+    ''' closes.
+    ''' </summary>
+    Protected Sub ImProgramm(schritt As CrossAppDomainDelegate)
+        Environment.SetEnvironmentVariable("XDG_DATA_HOME", Ordner)
+        Dim basis = AppDomain.CurrentDomain.BaseDirectory
+        Dim domain = AppDomain.CreateDomain("Programm", Nothing, New AppDomainSetup With {.ApplicationBase = basis, .ConfigurationFile = Path.Combine(basis, "Batterie anzeige.exe.config")})
+        Try
+            domain.SetData("Schritt", schritt)
+            domain.DoCallBack(AddressOf Anmelden)
+            domain.ExecuteAssembly(Path.Combine(basis, "Batterie anzeige.exe"))
+            Dim fehler = CStr(domain.GetData("Fehler"))
+            Assert.True(fehler Is Nothing, fehler)
+        Finally
+            AppDomain.Unload(domain)
+            Environment.SetEnvironmentVariable("XDG_DATA_HOME", Nothing)
+        End Try
+    End Sub
+
+    Private Shared Sub Anmelden()
+        AddHandler System.Windows.Forms.Application.Idle, AddressOf Leerlauf
+    End Sub
+
+    Private Shared Sub Leerlauf(sender As Object, e As EventArgs)
+        RemoveHandler System.Windows.Forms.Application.Idle, AddressOf Leerlauf
+        Try
+            CType(AppDomain.CurrentDomain.GetData("Schritt"), CrossAppDomainDelegate)()
+        Catch ex As Exception
+            AppDomain.CurrentDomain.SetData("Fehler", ex.ToString())
+        End Try
+        MyProject.Forms.Form3.Close()
     End Sub
 
     Protected Shared Function Offen(Of T As Form)() As T
