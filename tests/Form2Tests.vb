@@ -201,21 +201,22 @@ Public Class Form2Tests
         Dim spenden = "http://www.softwarehouse.example/Donate.html"
         Dim f = MyProject.Forms.Form2
         f.Show()
-        Dim links = {Tuple.Create(Of Control, String)(f.Button5, "http://softwarehouse.example/"),
-                     Tuple.Create(Of Control, String)(f.Button2, "http://softwarehouse.example/Software/SystemInfo/SystemInfo.html"),
-                     Tuple.Create(Of Control, String)(f.Button6, spenden),
-                     Tuple.Create(Of Control, String)(f.Button8, spenden),
-                     Tuple.Create(Of Control, String)(f.Button9, "http://softwarehouse.example/Software/BatterieBar/Autostart%20Add-On.html"),
-                     Tuple.Create(Of Control, String)(f.Label1, spenden),
-                     Tuple.Create(Of Control, String)(f.PictureBox2, spenden),
-                     Tuple.Create(Of Control, String)(f.PictureBox12, "http://softwarehouse.example")}
-        For i = 0 To links.Length - 1
-            Raise(links(i).Item1, "OnClick")
+        Dim links As New Dictionary(Of Control, String) From {
+            {f.Button5, "http://softwarehouse.example/"},
+            {f.Button2, "http://softwarehouse.example/Software/SystemInfo/SystemInfo.html"},
+            {f.Button6, spenden}, {f.Button8, spenden},
+            {f.Button9, "http://softwarehouse.example/Software/BatterieBar/Autostart%20Add-On.html"},
+            {f.Label1, spenden}, {f.PictureBox2, spenden},
+            {f.PictureBox12, "http://softwarehouse.example"}}
+        Dim i = 0
+        For Each link In links
+            Raise(link.Key, "OnClick")
+            i += 1
             Dim bis = Date.Now.AddSeconds(10)
-            While (Not File.Exists(uebergeben) OrElse File.ReadAllLines(uebergeben).Length <= i) AndAlso Date.Now < bis
+            While (Not File.Exists(uebergeben) OrElse File.ReadAllLines(uebergeben).Length < i) AndAlso Date.Now < bis
                 Threading.Thread.Sleep(20)
             End While
-            Assert.Equal(links(i).Item2, File.ReadAllLines(uebergeben).Last())
+            Assert.Equal(link.Value, File.ReadAllLines(uebergeben).Last())
         Next
         Assert.Same(f, Offen(Of Form2)())
     End Sub
