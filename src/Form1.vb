@@ -16,7 +16,7 @@ Public Class Form1
         Dim powerStatus As PowerStatus
         powerStatus = SystemInformation.PowerStatus
 
-        ProgressBar1.Value = powerStatus.BatteryLifePercent * 100
+        ProgressBar1.Value = Math.Min(powerStatus.BatteryLifePercent * 100, ProgressBar1.Maximum)
         Label1.Text = "Batterie " & ProgressBar1.Value & " %"
     End Sub
 End Class

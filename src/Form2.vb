@@ -27,12 +27,15 @@ Public Class Form2
         Dim objSR As IO.StreamReader
         ''' StreamReader initialisieren
         objSR = New IO.StreamReader(objAntwort.GetResponseStream())
-        ''' Bild einlesen
-        bildausinternet = Image.FromStream(objSR.BaseStream)
+        ''' Bild in den Speicher kopieren, denn das Bild liest aus seinem Stream, solange es lebt
+        Dim objKopie As New IO.MemoryStream()
+        objSR.BaseStream.CopyTo(objKopie)
         ''' StreamReader schliessen
         objSR.Close()
         ''' WebResponse-Objekt schliessen
         objAntwort.Close()
+        ''' Bild einlesen
+        bildausinternet = Image.FromStream(objKopie)
     End Function
     ''' <summary>
     ''' Copies "&lt;name&gt;.exe" from the current working directory into the user's Startup folder,
@@ -141,20 +144,18 @@ Public Class Form2
                 End If
 
 
-                ' Taskbar is written only on this path. In all other cases it is left unchanged
-                ' here.
-                If CheckBox10.Checked = True Then
-                    My.Settings.Taskbar = "YES"
-
-                Else
-                    My.Settings.Taskbar = "NO"
-
-                End If
-
                 My.Settings.BildNR = "2"
                 My.Settings.Save()
 
             End Try
+        End If
+
+        If CheckBox10.Checked = True Then
+            My.Settings.Taskbar = "YES"
+
+        Else
+            My.Settings.Taskbar = "NO"
+
         End If
 
         ' The design radio buttons share one tab, so at most one of them is checked. If none is
@@ -354,7 +355,7 @@ Public Class Form2
     ''' <summary>
     ''' Checked registers the startup copy; unchecked removes it.
     ''' </summary>
-    Private Sub CheckBox5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox5.CheckedChanged
         If CheckBox5.Checked = True Then
             RegisterAutostart("Batterie anzeige")
         End If

@@ -30,11 +30,11 @@ Public Class Form3
 
         ' Ram von 100 % 
         Dim from_percent As Long
-        from_percent = My.Computer.Info.AvailablePhysicalMemory * 100
+        from_percent = user * 100
 
         Dim result As Long
-        ' This is the free share, not the used one: 4,294,967,296 bytes available times 100,
-        ' divided by 17,179,869,184 total, gives 25, while Label6 shows the 12 GB in use.
+        ' The share in use, as Label6 shows: 12,884,901,888 bytes in use times 100, divided by
+        ' 17,179,869,184 total, gives 75.
         result = Val(from_percent / My.Computer.Info.TotalPhysicalMemory)
 
         'Prozzessbar2 = Processor RAM
@@ -52,8 +52,8 @@ Public Class Form3
         powerStatus = SystemInformation.PowerStatus
 
         ' BatteryLifePercent is a fraction from 0 to 1, so 0.57 becomes 57. The bar keeps its
-        ' default range of 0 to 100.
-        ProgressBar1.Value = powerStatus.BatteryLifePercent * 100
+        ' default range of 0 to 100; an unknown charge (2.55) shows as full.
+        ProgressBar1.Value = Math.Min(powerStatus.BatteryLifePercent * 100, ProgressBar1.Maximum)
 
         Label1.Text = "Batterie " & ProgressBar1.Value & " %"
         Label7.Text = "Batterie " & ProgressBar1.Value & " %"
@@ -76,9 +76,13 @@ Public Class Form3
                     filepath2 = My.Application.Info.DirectoryPath + "\Designs\Back1.jpg"
 
 
-                    ' Back.jpg is read before BildNR is checked, so if it is missing the catch
-                    ' below uses the fallback image even when Back1.jpg would be chosen.
-                    PictureBox5.Image = Image.FromFile(System.Environment.GetEnvironmentVariable("USERPROFILE") + "\Documents\Tortavo SystemInfo\Back.jpg")
+                    ' Back.jpg is read before BildNR is checked; if it is missing, BildNR still
+                    ' chooses Back1.jpg below.
+                    Try
+                        PictureBox5.Image = Image.FromFile(System.Environment.GetEnvironmentVariable("USERPROFILE") + "\Documents\Tortavo SystemInfo\Back.jpg")
+                        PictureBox5.Image.Dispose()
+                    Catch ex1 As Exception
+                    End Try
 
                     If My.Settings.BildNR = "1" Then
                         PictureBox5.Image = Image.FromFile(System.Environment.GetEnvironmentVariable("USERPROFILE") + "\Documents\Tortavo SystemInfo\Back.jpg")
@@ -191,7 +195,7 @@ Public Class Form3
         Dim powerStatus As PowerStatus
         powerStatus = SystemInformation.PowerStatus
 
-        ProgressBar1.Value = powerStatus.BatteryLifePercent * 100
+        ProgressBar1.Value = Math.Min(powerStatus.BatteryLifePercent * 100, ProgressBar1.Maximum)
         Label1.Text = "Batterie " & ProgressBar1.Value & " %"
         Label7.Text = "Batterie " & ProgressBar1.Value & " %"
 
@@ -228,8 +232,11 @@ Public Class Form3
                 CheckBox1.CheckState = CheckState.Checked
 
             Catch ex As Exception
-                Speech = CreateObject("SAPI.spvoice")  ' gets the object for the Sapi speech engine
-                Speech.speak("Attention")
+                Try
+                    Speech = CreateObject("SAPI.spvoice")  ' gets the object for the Sapi speech engine
+                    Speech.speak("Attention")
+                Catch ex1 As Exception
+                End Try
             End Try
         End If
 
@@ -281,7 +288,7 @@ Public Class Form3
         Label4.Text = "RAM " + temp.ToString("N") + " GB"
         ' Ram von 100 % 
         Dim from_percent As Long
-        from_percent = My.Computer.Info.AvailablePhysicalMemory * 100
+        from_percent = user * 100
 
         Dim result As Long
         result = Val(from_percent / My.Computer.Info.TotalPhysicalMemory)
@@ -312,7 +319,7 @@ Public Class Form3
 
         theScreen = New Bitmap(System.Windows.Forms.SystemInformation.VirtualScreen.Width, SystemInformation.VirtualScreen.Height)
         screenGraph = Graphics.FromImage(theScreen)
-        screenGraph.CopyFromScreen(0, 0, 0, 0, theScreen.Size)
+        screenGraph.CopyFromScreen(SystemInformation.VirtualScreen.Location, Point.Empty, theScreen.Size)
         screenGraph.Dispose()
 
         Return theScreen
@@ -326,8 +333,10 @@ Public Class Form3
 
         theScreen = New Bitmap(System.Windows.Forms.SystemInformation.VirtualScreen.Width, SystemInformation.VirtualScreen.Height)
         screenGraph = Graphics.FromImage(theScreen)
-        screenGraph.CopyFromScreen(0, 0, 0, 0, theScreen.Size)
+        screenGraph.CopyFromScreen(SystemInformation.VirtualScreen.Location, Point.Empty, theScreen.Size)
+        screenGraph.Dispose()
 
+        If PictureBox14.Image IsNot Nothing Then PictureBox14.Image.Dispose()
         PictureBox14.Image = theScreen
 
         Me.Opacity = 1
@@ -352,10 +361,12 @@ Public Class Form3
         ' The bitmap is sized to the virtual screen, which spans all monitors.
         theScreen = New Bitmap(System.Windows.Forms.SystemInformation.VirtualScreen.Width, SystemInformation.VirtualScreen.Height)
         screenGraph = Graphics.FromImage(theScreen)
-        screenGraph.CopyFromScreen(0, 0, 0, 0, theScreen.Size)
+        screenGraph.CopyFromScreen(SystemInformation.VirtualScreen.Location, Point.Empty, theScreen.Size)
+        screenGraph.Dispose()
 
         ' The hidden PictureBox14 holds the capture until FileOk saves it. A cancelled dialog
-        ' leaves it there.
+        ' leaves it there until the next capture replaces it.
+        If PictureBox14.Image IsNot Nothing Then PictureBox14.Image.Dispose()
         PictureBox14.Image = theScreen
 
         Me.Opacity = 1

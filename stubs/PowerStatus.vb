@@ -31,12 +31,13 @@ Public Class PowerStatus
     Public Shared CapacityFile As String = "/sys/class/power_supply/BAT0/capacity"
 
     ''' <summary>
-    ''' A fraction from 0 to 1, as on Windows. A machine with no battery file reports a full charge.
+    ''' A fraction from 0 to 1, as on Windows. A machine with no battery file reports 2.55, as Windows
+    ''' does when the charge is unknown (255).
     ''' </summary>
     Public ReadOnly Property BatteryLifePercent As Single
         Get
             If Not IO.File.Exists(CapacityFile) Then
-                Return 1
+                Return 2.55F
             End If
             Return CSng(IO.File.ReadAllText(CapacityFile).Trim()) / 100
         End Get

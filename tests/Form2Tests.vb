@@ -90,6 +90,7 @@ Public Class Form2Tests
             Settings.BildNR = "2"
             Dim f = MyProject.Forms.Form2
             f.Show()
+            f.CheckBox10.Checked = True
             f.Button1.PerformClick()
         End Using
 
@@ -97,7 +98,7 @@ Public Class Form2Tests
         Using bild = Image.FromFile(Back)
             Assert.Equal(New Size(40, 30), bild.Size)
         End Using
-        Assert.Equal("1", Settings.BildNR)
+        Assert.Equal({"1", "YES"}, {Settings.BildNR, Settings.Taskbar})
     End Sub
 
     <Fact>
@@ -187,11 +188,12 @@ Public Class Form2Tests
     <Fact>
     Public Sub Autostart_KopiertDieExeUndEntferntSie()
         Dim ziel = Environment.GetFolderPath(Environment.SpecialFolder.Startup) & "\Batterie anzeige.exe"
+        Settings.Sprache = ""
         Dim f = MyProject.Forms.Form2
-        f.RegisterAutostart("Batterie anzeige")
+        f.CheckBox5.Checked = True
         Assert.Equal(File.ReadAllBytes("Batterie anzeige.exe"), File.ReadAllBytes(ziel))
 
-        f.RemoveAutostart("Batterie anzeige")
+        f.CheckBox5.Checked = False
         Assert.False(File.Exists(ziel))
     End Sub
 
@@ -230,5 +232,9 @@ Public Class Form2Tests
         Dim alt = Offen(Of Form1)()
         Assert.Equal(57, alt.ProgressBar1.Value)
         Assert.Equal("Batterie 57 %", alt.Label1.Text)
+
+        File.Delete(Batterie_anzeige.PowerStatus.CapacityFile)
+        Raise(alt.Timer1, "OnTick")
+        Assert.Equal("Batterie 100 %", alt.Label1.Text)
     End Sub
 End Class

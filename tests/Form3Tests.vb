@@ -17,9 +17,24 @@ Public Class Form3Tests
         Assert.Equal(57, f.ProgressBar1.Value)
         Assert.Matches("^CPU: \d+ %$", f.Label5.Text)
         Assert.Matches("^RAM: [\d.,]+ GB$", f.Label6.Text)
+        RamBalkenZeigtBelegt(f)
+    End Sub
+
+    Private Shared Sub RamBalkenZeigtBelegt(f As Form3)
         Dim info As New Microsoft.VisualBasic.Devices.ComputerInfo()
-        Dim frei = CInt(info.AvailablePhysicalMemory * 100 / info.TotalPhysicalMemory)
-        Assert.InRange(f.ProgressBar3.Value, frei - 3, frei + 3)
+        Dim belegt = CInt((info.TotalPhysicalMemory - info.AvailablePhysicalMemory) * 100 / info.TotalPhysicalMemory)
+        Assert.InRange(f.ProgressBar3.Value, belegt - 3, belegt + 3)
+    End Sub
+
+    <Fact>
+    Public Sub OhneBatterie_ZeigenStartUndTimer3Voll()
+        File.Delete(Batterie_anzeige.PowerStatus.CapacityFile)
+        Dim f = MyProject.Forms.Form3
+        f.Show()
+        Assert.Equal(100, f.ProgressBar1.Value)
+
+        Raise(f.Timer3, "OnTick")
+        Assert.Equal("Batterie 100 %", f.Label7.Text)
     End Sub
 
     <Theory>
@@ -44,14 +59,21 @@ Public Class Form3Tests
         Assert.InRange(Date.Parse(f.Text), Date.Now.AddSeconds(-5), Date.Now)
         Assert.Matches("^CPU \d+ %$", f.Label3.Text)
         Assert.Matches("^RAM [\d.,]+ GB$", f.Label4.Text)
+        RamBalkenZeigtBelegt(f)
     End Sub
 
     <Fact>
     Public Sub Timer3_WarntBei20EinmalUndGibtDieSperreUeber20Frei()
-        Dim gesagt = Aufzeichner("espeak-ng")
         Dim f = MyProject.Forms.Form3
         f.Show()
         Batterie("20")
+        Dim pfad = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", Ordner)
+        Raise(f.Timer3, "OnTick")
+        Assert.False(f.CheckBox1.Checked)
+
+        Environment.SetEnvironmentVariable("PATH", pfad)
+        Dim gesagt = Aufzeichner("espeak-ng")
         Raise(f.Timer3, "OnTick")
         Assert.Equal("Batterie 20 %", f.Label1.Text)
         Assert.True(f.CheckBox1.Checked)
@@ -143,19 +165,20 @@ Public Class Form3Tests
         Dim back1 = Profil & "\Documents\Tortavo SystemInfo\Back1.jpg"
         Settings.Bild = "1"
 
-        Settings.BildNR = "2"
+        Settings.BildNR = "1"
         Call New Bitmap(30, 10).Save(back1)
         Dim f = MyProject.Forms.Form3
         f.Show()
         Assert.Same(f.PictureBox13.Image, f.PictureBox5.Image)
         f.Close()
 
-        Call New Bitmap(20, 10).Save(back)
+        Settings.BildNR = "2"
         f = MyProject.Forms.Form3
         f.Show()
         Assert.Equal(New Size(30, 10), f.PictureBox5.Image.Size)
         f.Close()
 
+        Call New Bitmap(20, 10).Save(back)
         Settings.BildNR = "1"
         f = MyProject.Forms.Form3
         f.Show()
