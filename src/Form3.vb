@@ -65,17 +65,6 @@ Public Class Form3
 
                 Try
 
-                    Dim filepath As String
-                    Dim filepath1 As String
-                    Dim filepath2 As String
-
-                    Dim Text As String = "\Documents\Tortavo SystemInfo\Back.jpg"
-
-                    filepath = System.Environment.GetEnvironmentVariable("USERPROFILE") + Text
-                    filepath1 = My.Application.Info.DirectoryPath + "\Designs\Back.jpg"
-                    filepath2 = My.Application.Info.DirectoryPath + "\Designs\Back1.jpg"
-
-
                     ' Back.jpg is read before BildNR is checked; if it is missing, BildNR still
                     ' chooses Back1.jpg below.
                     Try
