@@ -76,8 +76,6 @@ Public Class Form2
 
 
 
-        Dim Pfad As String = Environment.GetEnvironmentVariable("USERPROFILE") & FileName
-        Dim Pfad1 As String = Environment.GetEnvironmentVariable("USERPROFILE") & FileName1
         Dim Pfad2 As String = Environment.GetEnvironmentVariable("USERPROFILE") & FileName
         Dim Pfad3 As String = Environment.GetEnvironmentVariable("USERPROFILE") & FileName1
         Dim FolderPath As String = Environment.GetEnvironmentVariable("USERPROFILE") & "\Documents\Tortavo SystemInfo\"
